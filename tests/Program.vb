@@ -1,7 +1,3 @@
-Imports System.Threading
-Imports Xunit.Abstractions
-Imports Xunit.Sdk
-
 ''' <summary>
 ''' Starts the program once for the whole run, as its own start does (My.Application.Run on an STA
 ''' thread), and reaches its windows on that thread.
