@@ -69,9 +69,10 @@ Module Program
     ''' <summary>Clicks b, then answers the modal dialog that the click opens with reply.</summary>
     Sub Answer(b As Button, reply As Action(Of Form))
         Dim f = started
+        Dim isDialog As Func(Of Form, Boolean) = Function(d) d IsNot f AndAlso d.Visible
         Dim pending = f.BeginInvoke(New Action(Sub() b.PerformClick()))
-        WaitFor(Function() Run(Function() Application.OpenForms.Cast(Of Form).Any(Function(d) d IsNot f AndAlso d.Visible)))
-        Run(Sub() reply(Application.OpenForms.Cast(Of Form).Last(Function(d) d IsNot f AndAlso d.Visible)))
+        WaitFor(Function() Run(Function() Application.OpenForms.Cast(Of Form).Any(isDialog)))
+        Run(Sub() reply(Application.OpenForms.Cast(Of Form).Last(isDialog)))
         f.EndInvoke(pending)
     End Sub
 
@@ -81,8 +82,13 @@ Module Program
         Return path.Replace("\"c, IO.Path.DirectorySeparatorChar)
     End Function
 
+    ''' <summary>The file that Form1 keeps the note of this colour in.</summary>
+    Function NoteFile(colour As String) As String
+        Return IO.Path.Combine(NotesFolder(), colour & ".rtf")
+    End Function
+
     Function NoteText(colour As String) As String
-        Return File.ReadAllText(IO.Path.Combine(NotesFolder(), colour & ".rtf"))
+        Return File.ReadAllText(NoteFile(colour))
     End Function
 End Module
 
