@@ -10,6 +10,7 @@ Public Class Form1Tests
     Sub T01_StartWaitsForTheActivationWindow()
         Dim f = Main()
         Dim reg = ActivationWindow()
+        Follow(reg.LinkLabel1)
         Assert.False(Run(Function() reg.Button1.Enabled))
         Run(Sub() reg.Close())
         Thread.Sleep(500)
@@ -182,6 +183,15 @@ Public Class Form1Tests
                 f.VložitToolStripMenuItem.PerformClick()
             End Sub)
         Assert.Equal("defdefabc ", Shown(f))
+    End Sub
+
+    <Fact>
+    Sub T11_LinksOpenTheBrowser()
+        Dim f = Activated()
+        Follow(f.LinkLabel1)
+        WaitFor(Function() Browsed().Contains("http://notes.example"))
+        Assert.Contains("http://activation-site.example", Browsed())
+        Assert.True(Run(Function() f.Visible))
     End Sub
 
     ''' <summary>The note's text without line ends: Mono's rich text box adds one to each paste.</summary>

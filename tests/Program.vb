@@ -5,10 +5,13 @@
 Module Program
     Private started As Form1
     Private passed As Boolean
+    Private ReadOnly browsedFile As String = Path.Combine(Path.GetTempPath(), "browsed-" & Guid.NewGuid().ToString("N"))
 
     ''' <summary>The main window, once the program has been started.</summary>
     Function Main() As Form1
         If started Is Nothing Then
+            File.WriteAllText(browsedFile & ".sh", "echo ""$1"" >> " & browsedFile & vbLf)
+            Environment.SetEnvironmentVariable("BROWSER", "sh " & browsedFile & ".sh")
             Dim ui As New Thread(Sub() Gold__MyMemory.My.Application.Run(New String() {}))
             ui.SetApartmentState(ApartmentState.STA)
             ui.IsBackground = True
@@ -65,6 +68,17 @@ Module Program
         Click(b)
         Run(Sub() started.RichTextBox1.Text = text)
     End Sub
+
+    ''' <summary>Clicks the link as a click does: LinkLabel raises LinkClicked with its link.</summary>
+    Sub Follow(link As LinkLabel)
+        Dim onLinkClicked = GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Run(Sub() onLinkClicked.Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))}))
+    End Sub
+
+    ''' <summary>The URLs that the program has handed to the browser ($BROWSER records them).</summary>
+    Function Browsed() As String
+        Return If(File.Exists(browsedFile), File.ReadAllText(browsedFile), "")
+    End Function
 
     ''' <summary>Clicks b, then answers the modal dialog that the click opens with reply.</summary>
     Sub Answer(b As Button, reply As Action(Of Form))
