@@ -36,7 +36,7 @@ Module Program
         If Not passed Then
             Dim reg = ActivationWindow()
             WaitFor(Function() Run(Function() reg.Button1.Enabled), 20)
-            Run(Sub() reg.Button1.PerformClick())
+            Click(reg.Button1)
             WaitFor(Function() Run(Function() Not reg.Visible))
             passed = True
         End If
