@@ -22,9 +22,10 @@ Public Class Form1
     ''' </summary>
     Private Sub otevřít()
         ' Clearing the text raises TextChanged, which marks the note as changed and advances the
-        ' counter. The reset and relabel below undo both effects.
-        RichTextBox1.Text = ""
+        ' counter. The counter is reset first, so a full one cannot autosave the empty box into the
+        ' new note's file, and the reset and relabel below undo both effects.
         ToolStripProgressBar1.Value = 0
+        RichTextBox1.Text = ""
 
         If My.Computer.FileSystem.FileExists(appath & barva & ".rtf") Then
             RichTextBox1.LoadFile(appath & barva & ".rtf", RichTextBoxStreamType.RichText)

@@ -66,6 +66,13 @@ Public Class Form1Tests
         Run(Sub() f.RichTextBox1.AppendText("x"))
         Assert.Equal("Poznámka automaticky uložena", Run(Function() f.ToolStripLabel1.Text))
         Assert.Contains(New String("x"c, 31), NoteText("orange"))
+        For i = 1 To 29
+            Run(Sub() f.RichTextBox1.AppendText("y"))
+        Next
+        File.WriteAllText(NoteFile("red"), "{\rtf1\ansi red note\par}")
+        Click(f.Button4)
+        Assert.Contains("red note", NoteText("red"))
+        Assert.Contains("red note", Run(Function() f.RichTextBox1.Text))
     End Sub
 
     <Fact>
