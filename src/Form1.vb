@@ -147,8 +147,9 @@ Public Class Form1
         ' The stamp is pasted through the clipboard, which replaces whatever the user had copied.
         Clipboard.SetText(Date.Today & vbNewLine & vbNewLine & vbNewLine & vbNewLine)
         RichTextBox1.Paste()
-        ' This is an extra step on top of the one TextChanged adds for the paste.
-        ToolStripProgressBar1.Value += 1
+        ' This is an extra step on top of the one TextChanged adds for the paste. Increment stops at
+        ' the maximum, where the next change autosaves.
+        ToolStripProgressBar1.Increment(1)
 
     End Sub
 
@@ -156,7 +157,7 @@ Public Class Form1
         RichTextBox1.Select(0, 0)
         Clipboard.SetText(TimeString & vbNewLine & vbNewLine & vbNewLine & vbNewLine)
         RichTextBox1.Paste()
-        ToolStripProgressBar1.Value += 1
+        ToolStripProgressBar1.Increment(1)
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
@@ -171,7 +172,7 @@ Public Class Form1
         RichTextBox1.Select(0, 0)
         Clipboard.SetText(Now & vbNewLine & vbNewLine & vbNewLine & vbNewLine)
         RichTextBox1.Paste()
-        ToolStripProgressBar1.Value += 1
+        ToolStripProgressBar1.Increment(1)
 
         Clipboard.SetDataObject(iData)
     End Sub

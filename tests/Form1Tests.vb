@@ -102,6 +102,15 @@ Public Class Form1Tests
         Assert.StartsWith(CStr(Date.Today), Run(Function() f.RichTextBox1.Text))
         Assert.EndsWith("end", Run(Function() f.RichTextBox1.Text))
         Assert.Equal("copied before", Run(Function() Clipboard.GetText()))
+        For Each stamp In {f.Button6, f.Button7, f.Button8}
+            Click(f.Button2)
+            For i = 1 To 29
+                Run(Sub() f.RichTextBox1.AppendText("y"))
+            Next
+            Click(stamp)
+            Run(Sub() f.RichTextBox1.AppendText("y"))
+            Assert.Equal("Poznámka automaticky uložena", Run(Function() f.ToolStripLabel1.Text))
+        Next
     End Sub
 
     <Fact>
