@@ -198,6 +198,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Return
         ' The new font carries a single style, so toggling bold drops italic or underline already
         ' on the selection. It also takes the box's font family rather than the selection's.
         If RichTextBox1.SelectionFont.Bold = False Then
@@ -210,6 +211,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Return
         If RichTextBox1.SelectionFont.Italic = False Then
             RichTextBox1.SelectionFont = New Font(RichTextBox1.Font.FontFamily, _
             RichTextBox1.SelectionFont.Size, FontStyle.Italic)
@@ -220,6 +222,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
+        If RichTextBox1.SelectionFont Is Nothing Then Return
         If RichTextBox1.SelectionFont.Underline = False Then
             RichTextBox1.SelectionFont = New Font(RichTextBox1.Font.FontFamily, _
             RichTextBox1.SelectionFont.Size, FontStyle.Underline)
@@ -245,11 +248,13 @@ Public Class Form1
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         ' Zvětšení textu
+        If RichTextBox1.SelectionFont Is Nothing Then Return
         RichTextBox1.SelectionFont = New Font(RichTextBox1.Font.FontFamily, _
           RichTextBox1.SelectionFont.Size + 2)
     End Sub
 
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        If RichTextBox1.SelectionFont Is Nothing OrElse RichTextBox1.SelectionFont.Size <= 2 Then Return
         RichTextBox1.SelectionFont = New Font(RichTextBox1.Font.FontFamily, _
             RichTextBox1.SelectionFont.Size - 2)
     End Sub

@@ -167,6 +167,14 @@ Public Class Form1Tests
         Assert.Equal(size - 2, Run(Function() f.RichTextBox1.SelectionFont.Size))
         Run(Sub() f.ComboBox1.SelectedItem = "24")
         Assert.Equal(24.0F, Run(Function() f.RichTextBox1.SelectionFont.Size))
+        Run(Sub() f.RichTextBox1.Select(0, 2))
+        Click(f.Button18)
+        Run(Sub() f.RichTextBox1.Select(1, 3))
+        Dim mixed = Run(Function() f.RichTextBox1.Rtf)
+        For Each button In {f.Button12, f.Button13, f.Button14, f.Button18, f.Button19}
+            Click(button)
+        Next
+        Assert.Equal(mixed, Run(Function() f.RichTextBox1.Rtf))
     End Sub
 
     <Fact>
