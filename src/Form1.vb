@@ -174,7 +174,7 @@ Public Class Form1
         RichTextBox1.Paste()
         ToolStripProgressBar1.Increment(1)
 
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
@@ -336,7 +336,7 @@ Public Class Form1
         End Try
         Clipboard.SetImage(Button27.BackgroundImage)
         RichTextBox1.Paste()
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
@@ -348,7 +348,7 @@ Public Class Form1
         End Try
         Clipboard.SetImage(Button28.BackgroundImage)
         RichTextBox1.Paste()
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
@@ -360,7 +360,7 @@ Public Class Form1
         End Try
         Clipboard.SetImage(Button30.BackgroundImage)
         RichTextBox1.Paste()
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
@@ -372,7 +372,7 @@ Public Class Form1
         End Try
         Clipboard.SetImage(Button29.BackgroundImage)
         RichTextBox1.Paste()
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub Button32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button32.Click
@@ -384,7 +384,7 @@ Public Class Form1
         End Try
         Clipboard.SetImage(Button32.BackgroundImage)
         RichTextBox1.Paste()
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
@@ -396,7 +396,7 @@ Public Class Form1
         End Try
         Clipboard.SetImage(Button31.BackgroundImage)
         RichTextBox1.Paste()
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
@@ -408,7 +408,7 @@ Public Class Form1
         End Try
         Clipboard.SetImage(Button34.BackgroundImage)
         RichTextBox1.Paste()
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
@@ -420,7 +420,7 @@ Public Class Form1
         End Try
         Clipboard.SetImage(Button33.BackgroundImage)
         RichTextBox1.Paste()
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
@@ -432,7 +432,7 @@ Public Class Form1
         End Try
         Clipboard.SetImage(Button36.BackgroundImage)
         RichTextBox1.Paste()
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
@@ -444,7 +444,7 @@ Public Class Form1
         End Try
         Clipboard.SetImage(Button35.BackgroundImage)
         RichTextBox1.Paste()
-        Clipboard.SetDataObject(iData)
+        If iData IsNot Nothing Then Clipboard.SetDataObject(iData)
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
