@@ -197,7 +197,7 @@ Public Class Form1
         ToolStripLabel1.Text = "O programu"
     End Sub
 
-    Private Sub Button12_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         If RichTextBox1.SelectionFont Is Nothing Then Return
         ' The new font carries a single style, so toggling bold drops italic or underline already
         ' on the selection. It also takes the box's font family rather than the selection's.

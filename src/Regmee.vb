@@ -18,7 +18,7 @@ Public Class Regmee
         Me.Close()
     End Sub
 
-    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Regmee_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Cancels every close, Alt+F4 included, until the bar fills.
         If odchod = False Then e.Cancel = True
     End Sub
